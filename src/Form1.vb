@@ -242,7 +242,7 @@ Public Class Form1
             ' showing its previous text.
             If hid_GetAnalogChannel(hDevice, i, Ain) = True Then
                 ADC(i, Str(Ain))
-                Text1.Text = Text1.Text & "  AD#0 =" & Str(Ain)
+                Text1.Text = Text1.Text & "  AD#" & i & " =" & Str(Ain)
             End If
         Next i
     End Sub
