@@ -55,7 +55,7 @@ Public Class Form1
             ' The result is not checked, and the form marks the device closed either way.
             hid_CloseDevice(hDevice)
 
-            ' The read and ADC handlers test for -1 and exit early.
+            ' The read, ADC and output handlers test for -1 and exit early.
             hDevice = -1
             Text1.Text = "Device Close"
             Button1.Text = "Open"
@@ -148,6 +148,11 @@ Public Class Form1
         '*	Step 3. set digital output byte of Port 1(015B Out + Addr + Data)
         '*****************************************************************************************/
         Dim i As Integer
+        Dim lastData As Byte = outData
+
+        If hDevice = -1 Then
+            Exit Sub
+        End If
 
         ' The bit is toggled by adding or subtracting its weight, so outData stays within 0 to
         ' 255. For example, outData = 5 with port 2 gives 5 - 4 = 1.
@@ -158,7 +163,7 @@ Public Class Form1
         End If
         ' The whole byte is written, so all eight output pins are set from outData at once.
         ' outData is the only record of the output state, and its starting value of 0 matches the
-        ' "0" captions on the buttons.
+        ' "0" captions on the buttons. A failed write puts the last byte back.
         lResult = hid_SetDigitalByte(hDevice, &H3, outData)
 
         If lResult = True Then
@@ -218,6 +223,8 @@ Public Class Form1
                         Text1.Text = "P1D input port Error"
                 End Select
             Next i
+        Else
+            outData = lastData
         End If
     End Sub
 

@@ -62,6 +62,11 @@ Namespace Panel
         <Fact>
         Public Sub TogglesOutputBitsAndBackToZero()
             Click("Button1")
+            Click("Button1")
+            Click("P1D0")
+            Assert.Equal("0", Control("P1D0").Text)
+
+            Click("Button1")
             Click("P1D0")
             Click("P1D2")
             Assert.Equal({"1", "0", "1", "0", "0", "0", "0", "0"}, Texts("P1D"))
