@@ -20,7 +20,7 @@ Public Class Form1
     ''' <summary>
     ''' -1 marks the device as closed.
     ''' </summary>
-    Private hDevice As Integer
+    Private hDevice As Integer = -1
     Private DevType As Integer
     Private DevId As Integer
     Private TypeNum(12) As Integer
@@ -79,6 +79,7 @@ Public Class Form1
             Text1.Text = "Port0 =" & Str(inData)
         Else
             Text1.Text = "Port0 Read Error"
+            Exit Sub
         End If
 
         For i = 0 To 7
