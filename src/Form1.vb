@@ -241,10 +241,6 @@ Public Class Form1
             Exit Sub
         End If
 
-        If hDevice = -1 Then
-            Exit Sub
-        End If
-
         For i = 0 To 7
             ' Channel i is passed as the address. A failed read leaves that channel's label
             ' showing its previous text.
